@@ -1,0 +1,81 @@
+'Die Tests gehen durch die Standardinstanzen (My.Forms) des Programms, so wie dessen Fenster einander öffnen.
+'Kein Test erreicht eine MessageBox oder einen Dateidialog: die Datei wird statt des Dialogs in dateipfad gesetzt.
+Public Class FormTests
+    Implements IDisposable
+
+    Private ReadOnly Fenster As Global.Kryptoniet.My.MyProject.MyForms = Global.Kryptoniet.My.MyProject.Forms
+    Private ReadOnly datei As String = Path.GetTempFileName()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Fenster.Form4 = Nothing
+        Fenster.Form3 = Nothing
+        Fenster.Form2 = Nothing
+        Fenster.Form1 = Nothing
+        File.Delete(datei)
+    End Sub
+
+    Private Sub Anmelden(schlüssel As String)
+        Fenster.Form1.Show()
+        Fenster.Form1.Button3.PerformClick()
+        Fenster.Form4.TextBox1.Text = schlüssel
+        Fenster.Form4.Button1.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Form1_öffnet_die_Fenster()
+        Fenster.Form1.Show()
+        Fenster.Form1.Button1.PerformClick()
+        Assert.True(Fenster.Form2.Visible)
+        Fenster.Form1.Button2.PerformClick()
+        Assert.True(Fenster.Form3.Visible)
+        Fenster.Form1.Button3.PerformClick()
+        Assert.True(Fenster.Form4.Visible)
+        Assert.True(Fenster.Form4.GroupBox1.Visible)
+        Assert.False(Fenster.Form4.GroupBox2.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Anmelden_gibt_dem_offenen_Form2_den_Schlüssel()
+        Fenster.Form1.Show()
+        Fenster.Form1.Button1.PerformClick()
+        Dim form2 = Fenster.Form2
+        Dim form4 = Fenster.Form4
+        Assert.Equal(0.0, form2.schlüssel)
+
+        Anmelden("4711")
+
+        Assert.True(form4.IsDisposed)
+        form2.RichTextBox1.Text = "Hallo"
+        form2.dateipfad = datei
+        form2.verschlüsselnkurz()
+        '"Hallo" beginnt mit den Ziffern 00720097010801; dazu kommt der Schlüssel.
+        Assert.Equal("720097015512", File.ReadLines(datei).First())
+    End Sub
+
+    <Fact>
+    Public Sub Kurzer_Text_kommt_über_Form3_zurück()
+        Rundreise("Grüße aus Köln, 42 Äpfel!", False)
+    End Sub
+
+    <Fact>
+    Public Sub Langer_Text_kommt_über_Form3_zurück()
+        Rundreise(String.Concat(Enumerable.Repeat("Ein längerer geheimer Satz. ", 5)).TrimEnd(), True)
+    End Sub
+
+    Private Sub Rundreise(text As String, lang As Boolean)
+        Anmelden("98765")
+        Fenster.Form1.Button1.PerformClick()
+        Dim form2 = Fenster.Form2
+        form2.RichTextBox1.Text = text
+        form2.dateipfad = datei
+        If lang Then form2.verschlüsselnlang() Else form2.verschlüsselnkurz()
+
+        form2.Button2.PerformClick()
+        Dim form3 = Fenster.Form3
+        form3.dateipfad = datei
+        form3.Button2.PerformClick()
+        form3.Button1.PerformClick()
+
+        Assert.Equal(text, form3.RichTextBox2.Text.TrimEnd())
+    End Sub
+End Class
