@@ -62,6 +62,39 @@ Public Class FormTests
         Rundreise(String.Concat(Enumerable.Repeat("Ein längerer geheimer Satz. ", 5)).TrimEnd(), True)
     End Sub
 
+    <Fact>
+    Public Sub Kopieren_in_Form2_und_einfügen_in_Form3()
+        Fenster.Form1.Show()
+        Fenster.Form1.Button1.PerformClick()
+        Fenster.Form1.Button2.PerformClick()
+        Fenster.Form2.RichTextBox1.Text = "Kopie"
+        Fenster.Form2.RichTextBox1.Focus()
+        Fenster.Form2.ToolStripMenuItem2.PerformClick()
+        Fenster.Form3.RichTextBox2.Focus()
+        Fenster.Form3.ToolStripMenuItem1.PerformClick()
+        Assert.Equal("Kopie", Fenster.Form3.RichTextBox2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Doppelklick_macht_das_Feld_schreibbar_und_schließen_schließt()
+        Dim form2 = Fenster.Form2
+        Dim form3 = Fenster.Form3
+        form2.Show()
+        form3.Show()
+        For Each feld In {form2.RichTextBox2, form3.RichTextBox1}
+            Assert.True(feld.ReadOnly)
+            GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                Invoke(feld, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+            Assert.False(feld.ReadOnly)
+            Assert.Equal(Drawing.Color.Red, feld.BackColor)
+        Next
+
+        form2.Button3.PerformClick()
+        form3.SchließenToolStripMenuItem.PerformClick()
+        Assert.True(form2.IsDisposed)
+        Assert.True(form3.IsDisposed)
+    End Sub
+
     Private Sub Rundreise(text As String, lang As Boolean)
         Anmelden("98765")
         Fenster.Form1.Button1.PerformClick()
