@@ -55,6 +55,7 @@ Public Class Form2
         Dim code1array() As String
         Dim n As Integer
         Dim text As String = RichTextBox1.Text & "     "
+        text = text.PadRight(7 * ((text.Length + 6) \ 7)) ' nur volle Zeilen: 7 Zeichen sind zwei Zeilen zu 14 Ziffern
 
         Dim animation As String = ""
         Dim o As Integer
@@ -110,6 +111,10 @@ Public Class Form2
 
             For o = 0 To text.Length - 1
 
+                If AscW(code1array(o)) > 9999 Then
+                    MsgBox("Der Text enthält Zeichen, die sich nicht mit vier Ziffern verschlüsseln lassen.")
+                    Exit Sub
+                End If
                 animation = Char.ConvertToUtf32(code1array(o), 0)
 
                 If animation.ToString.Length = 1 Then
@@ -192,6 +197,7 @@ Public Class Form2
         RichTextBox2.Text = ""
         code = ""
         Dim text As String = RichTextBox1.Text & "     "
+        text = text.PadRight(7 * ((text.Length + 6) \ 7)) ' nur volle Zeilen: 7 Zeichen sind zwei Zeilen zu 14 Ziffern
         Dim sw As StreamWriter
         Dim animation As String = ""
         Dim s As Integer = 0
@@ -217,6 +223,10 @@ Public Class Form2
 
         For z = 0 To text.Length - 1
 
+            If AscW(zeile(z)) > 9999 Then
+                MsgBox("Der Text enthält Zeichen, die sich nicht mit vier Ziffern verschlüsseln lassen.")
+                Exit Sub
+            End If
             animation = Char.ConvertToUtf32(zeile(z), 0)
 
             If animation.ToString.Length = 1 Then
@@ -245,7 +255,7 @@ Public Class Form2
 
         start = 0
         If codestring.Length > 14 Then
-            For z = 0 To codearray.Length
+            For z = 0 To codearray.Length - 1
                 Try
                     codearray(z) = CDbl(codestring.Substring(start, 14))
 
@@ -324,7 +334,7 @@ Public Class Form2
     End Sub
 
     Private Sub TextdateiÖffnendefaultToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextdateiÖffnendefaultToolStripMenuItem.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim filename As String = OpenFileDialog1.FileName
         If My.Computer.FileSystem.FileExists(filename) Then
             Dim reader As StreamReader = My.Computer.FileSystem.OpenTextFileReader(filename, System.Text.Encoding.Default)
@@ -334,7 +344,7 @@ Public Class Form2
     End Sub
 
     Private Sub TextdateiÖffnenASCIIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextdateiÖffnenASCIIToolStripMenuItem.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim filename As String = OpenFileDialog1.FileName
         If My.Computer.FileSystem.FileExists(filename) Then
             Dim reader As StreamReader = My.Computer.FileSystem.OpenTextFileReader(filename, System.Text.Encoding.ASCII)
@@ -344,7 +354,7 @@ Public Class Form2
     End Sub
 
     Private Sub TextdateiÖffnenUTF32ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextdateiÖffnenUTF32ToolStripMenuItem.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim filename As String = OpenFileDialog1.FileName
         If My.Computer.FileSystem.FileExists(filename) Then
             Dim reader As StreamReader = My.Computer.FileSystem.OpenTextFileReader(filename, System.Text.Encoding.UTF32)

@@ -70,7 +70,7 @@ Public Class Form3
                     RichTextBox2.Text = RichTextBox2.Text & Char.ConvertFromUtf32(code.Substring(y, 4))
                     ProgressBar1.Value += 1
                     y += 4
-                Catch ex As Exception
+                Catch ex As Exception When y + 4 > code.Length
                     Exit For
                 End Try
                 ProgressBar1.Value += 1

@@ -1,5 +1,5 @@
 'Die Tests gehen durch die Standardinstanzen (My.Forms) des Programms, so wie dessen Fenster einander öffnen.
-'Kein Test erreicht eine MessageBox oder einen Dateidialog: die Datei wird statt des Dialogs in dateipfad gesetzt.
+'Die Datei wird statt des Dialogs in dateipfad gesetzt; MessageBox und Dateidialog schließt Abbrechen.
 Public Class FormTests
     Implements IDisposable
 
@@ -20,6 +20,21 @@ Public Class FormTests
         Fenster.Form4.TextBox1.Text = schlüssel
         Fenster.Form4.Button1.PerformClick()
     End Sub
+
+    'Schließt das erste modale Fenster, das nicht zum Programm gehört, und gibt seinen Titel zurück.
+    Private Function Abbrechen(aktion As Action) As String
+        Dim titel As String = Nothing
+        Dim uhr As New Timer() With {.Interval = 200}
+        AddHandler uhr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms
+                                     If f.GetType().Namespace <> "Kryptoniet" Then titel = f.Text : uhr.Stop() : f.Close() : Exit For
+                                 Next
+                             End Sub
+        uhr.Start()
+        aktion()
+        uhr.Dispose()
+        Return titel
+    End Function
 
     <Fact>
     Public Sub Form1_öffnet_die_Fenster()
@@ -55,11 +70,34 @@ Public Class FormTests
     <Fact>
     Public Sub Kurzer_Text_kommt_über_Form3_zurück()
         Rundreise("Grüße aus Köln, 42 Äpfel!", False)
+        Rundreise("Hallo", False)
     End Sub
 
     <Fact>
     Public Sub Langer_Text_kommt_über_Form3_zurück()
         Rundreise(String.Concat(Enumerable.Repeat("Ein längerer geheimer Satz. ", 5)).TrimEnd(), True)
+    End Sub
+
+    <Fact>
+    Public Sub Zeichen_über_9999_werden_nicht_verschlüsselt()
+        Dim form2 = Fenster.Form2
+        form2.Show()
+        form2.schlüssel = 4711
+        form2.RichTextBox1.Text = "a中b"
+        form2.dateipfad = datei
+        Assert.NotNull(Abbrechen(AddressOf form2.verschlüsselnkurz))
+        Assert.Equal("", File.ReadAllText(datei))
+    End Sub
+
+    <Fact>
+    Public Sub Textdatei_öffnen_abbrechen_lässt_den_Text_stehen()
+        File.WriteAllText(datei, "alt")
+        Dim form2 = Fenster.Form2
+        form2.Show()
+        form2.OpenFileDialog1.FileName = datei
+        form2.RichTextBox1.Text = "neu"
+        Assert.NotNull(Abbrechen(AddressOf form2.TextdateiÖffnendefaultToolStripMenuItem.PerformClick))
+        Assert.Equal("neu", form2.RichTextBox1.Text)
     End Sub
 
     <Fact>
