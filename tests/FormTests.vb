@@ -21,13 +21,13 @@ Public Class FormTests
         Fenster.Form4.Button1.PerformClick()
     End Sub
 
-    'Schließt das erste modale Fenster, das nicht zum Programm gehört, und gibt seinen Titel zurück.
+    'Schließt, bis die Aktion endet, jedes sichtbare Fenster, das nicht zum Programm gehört, und gibt seinen Titel zurück.
     Private Function Abbrechen(aktion As Action) As String
         Dim titel As String = Nothing
         Dim uhr As New Timer() With {.Interval = 200}
         AddHandler uhr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms
-                                     If f.GetType().Namespace <> "Kryptoniet" Then titel = f.Text : uhr.Stop() : f.Close() : Exit For
+                                     If f.Visible AndAlso f.GetType().Namespace <> "Kryptoniet" Then titel = f.Text : f.Close() : Exit For
                                  Next
                              End Sub
         uhr.Start()
@@ -91,13 +91,17 @@ Public Class FormTests
 
     <Fact>
     Public Sub Textdatei_öffnen_abbrechen_lässt_den_Text_stehen()
-        File.WriteAllText(datei, "alt")
+        'Ein eigener Ordner ohne Bilder: Monos Dateidialog verklemmt sich, wenn er beim Schließen noch Vorschaubilder lädt.
+        Dim ordner = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()))
+        Dim alt = Path.Combine(ordner.FullName, "alt.txt")
+        File.WriteAllText(alt, "alt")
         Dim form2 = Fenster.Form2
         form2.Show()
-        form2.OpenFileDialog1.FileName = datei
+        form2.OpenFileDialog1.FileName = alt
         form2.RichTextBox1.Text = "neu"
         Assert.NotNull(Abbrechen(AddressOf form2.TextdateiÖffnendefaultToolStripMenuItem.PerformClick))
         Assert.Equal("neu", form2.RichTextBox1.Text)
+        ordner.Delete(True)
     End Sub
 
     <Fact>
