@@ -52,12 +52,12 @@ Public Class Form2
         RichTextBox2.Text = ""
         code = ""
         Dim splitline As Integer
-        Dim code1array() As String
+        Dim zeichen() As String
         Dim n As Integer
         Dim text As String = RichTextBox1.Text & "     "
         text = text.PadRight(7 * ((text.Length + 6) \ 7)) ' nur volle Zeilen: 7 Zeichen sind zwei Zeilen zu 14 Ziffern
 
-        Dim animation As String = ""
+        Dim zeichencode As String = ""
         Dim o As Integer
 
         Dim sw As StreamWriter
@@ -66,7 +66,7 @@ Public Class Form2
         Dim z As Integer = 0
         Dim j As Integer
         Dim s As Integer = 0
-        Dim anzahl() As String
+        Dim abschnitte() As String
         Dim start As Integer = 0
         Dim maxlänge As Integer = 100
 
@@ -74,19 +74,19 @@ Public Class Form2
         start = 0
         maxlänge = 100
 
-        ReDim anzahl((text.Length - 1) \ maxlänge)
+        ReDim abschnitte((text.Length - 1) \ maxlänge)
 
 
 
         If text.Length > maxlänge Then
-            For z = 0 To anzahl.Length - 1
+            For z = 0 To abschnitte.Length - 1
 
                 Try
-                    anzahl(z) = (text.Substring(start, maxlänge))
+                    abschnitte(z) = (text.Substring(start, maxlänge))
 
                     start = start + maxlänge
                 Catch ex As Exception
-                    anzahl(z) = (text.Substring(start))
+                    abschnitte(z) = (text.Substring(start))
                     start = start + maxlänge
                     Exit For
                 End Try
@@ -95,14 +95,14 @@ Public Class Form2
         End If
 
 
-        ProgressBar1.Maximum = anzahl.Length
-        ReDim code1array(maxlänge)
-        For splitline = 0 To anzahl.Length - 1
+        ProgressBar1.Maximum = abschnitte.Length
+        ReDim zeichen(maxlänge)
+        For splitline = 0 To abschnitte.Length - 1
 
             s = 0
-            text = anzahl(splitline)
-            For n = 0 To anzahl(splitline).ToString.Length - 1
-                code1array(n) = (text.Substring(s, 1))
+            text = abschnitte(splitline)
+            For n = 0 To abschnitte(splitline).ToString.Length - 1
+                zeichen(n) = (text.Substring(s, 1))
 
                 s = s + 1
             Next
@@ -111,23 +111,23 @@ Public Class Form2
 
             For o = 0 To text.Length - 1
 
-                If AscW(code1array(o)) > 9999 Then
+                If AscW(zeichen(o)) > 9999 Then
                     MsgBox("Der Text enthält Zeichen, die sich nicht mit vier Ziffern verschlüsseln lassen.")
                     Exit Sub
                 End If
-                animation = Char.ConvertToUtf32(code1array(o), 0)
+                zeichencode = Char.ConvertToUtf32(zeichen(o), 0)
 
-                If animation.ToString.Length = 1 Then
-                    animation = "000" & animation
+                If zeichencode.ToString.Length = 1 Then
+                    zeichencode = "000" & zeichencode
                 End If
-                If animation.ToString.Length = 2 Then
-                    animation = "00" & animation
+                If zeichencode.ToString.Length = 2 Then
+                    zeichencode = "00" & zeichencode
                 End If
-                If animation.ToString.Length = 3 Then
-                    animation = "0" & animation
+                If zeichencode.ToString.Length = 3 Then
+                    zeichencode = "0" & zeichencode
                 End If
 
-                codestring = codestring & animation
+                codestring = codestring & zeichencode
 
             Next
 
@@ -199,21 +199,21 @@ Public Class Form2
         Dim text As String = RichTextBox1.Text & "     "
         text = text.PadRight(7 * ((text.Length + 6) \ 7)) ' nur volle Zeilen: 7 Zeichen sind zwei Zeilen zu 14 Ziffern
         Dim sw As StreamWriter
-        Dim animation As String = ""
+        Dim zeichencode As String = ""
         Dim s As Integer = 0
         Dim start As Integer = 0
         Dim z As Integer
         Dim maxlänge As Integer = 100
         Dim anzahl(text.Length - 1) As String
         Dim y As Integer = 0
-        Dim zeile(text.Length - 1) As String
+        Dim zeichen(text.Length - 1) As String
 
         ProgressBar1.Maximum = anzahl.Length
 
         y = 0
 
         For s = 0 To text.ToString.Length - 1
-            zeile(s) = text.Substring(y, 1)
+            zeichen(s) = text.Substring(y, 1)
 
             y = y + 1
         Next
@@ -223,23 +223,23 @@ Public Class Form2
 
         For z = 0 To text.Length - 1
 
-            If AscW(zeile(z)) > 9999 Then
+            If AscW(zeichen(z)) > 9999 Then
                 MsgBox("Der Text enthält Zeichen, die sich nicht mit vier Ziffern verschlüsseln lassen.")
                 Exit Sub
             End If
-            animation = Char.ConvertToUtf32(zeile(z), 0)
+            zeichencode = Char.ConvertToUtf32(zeichen(z), 0)
 
-            If animation.ToString.Length = 1 Then
-                animation = "000" & animation
+            If zeichencode.ToString.Length = 1 Then
+                zeichencode = "000" & zeichencode
             End If
-            If animation.ToString.Length = 2 Then
-                animation = "00" & animation
+            If zeichencode.ToString.Length = 2 Then
+                zeichencode = "00" & zeichencode
             End If
-            If animation.ToString.Length = 3 Then
-                animation = "0" & animation
+            If zeichencode.ToString.Length = 3 Then
+                zeichencode = "0" & zeichencode
             End If
 
-            codestring = codestring & animation
+            codestring = codestring & zeichencode
 
         Next
 
