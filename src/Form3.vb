@@ -19,34 +19,34 @@ Public Class Form3
             End If
             If dateipfad = "" Then Exit Sub
             'uebertragen der Daten vom Textdokument in eine andere Variable
-            Dim str(10000000) As String
+            Dim zeilen(10000000) As String
             Dim file As IO.StreamReader
             file = My.Computer.FileSystem.OpenTextFileReader(dateipfad, Encoding.Default)
             Dim x As Integer = 0
             Dim da As Integer = 1000000000
             For x = 0 To da
                 Try
-                    str(x) = file.ReadLine
-                    If str(x) = "" Then Exit For
+                    zeilen(x) = file.ReadLine
+                    If zeilen(x) = "" Then Exit For
                 Catch ex As Exception
                     Exit For
                 End Try
             Next
             file.Close()
             'Daten entschluesseln
-            Dim str1(x) As String
-            For x = 0 To str1.Length - 2
-                str1(x) = CDbl(str(x)) - schlüssel
+            Dim zahlen(x) As String
+            For x = 0 To zahlen.Length - 2
+                zahlen(x) = CDbl(zeilen(x)) - schlüssel
             Next
             'Daten anzeigen und sind die daten zu kurz anfuegen von 5-0
             Dim s As String = ""
-            For x = 0 To str1.Length - 2
-                If str1(x).Length = 9 Then s = s & "00000" & str1(x)
-                If str1(x).Length = 10 Then s = s & "0000" & str1(x)
-                If str1(x).Length = 11 Then s = s & "000" & str1(x)
-                If str1(x).Length = 12 Then s = s & "00" & str1(x)
-                If str1(x).Length = 13 Then s = s & "0" & str1(x)
-                If str1(x).Length > 13 Then s = s & str1(x)
+            For x = 0 To zahlen.Length - 2
+                If zahlen(x).Length = 9 Then s = s & "00000" & zahlen(x)
+                If zahlen(x).Length = 10 Then s = s & "0000" & zahlen(x)
+                If zahlen(x).Length = 11 Then s = s & "000" & zahlen(x)
+                If zahlen(x).Length = 12 Then s = s & "00" & zahlen(x)
+                If zahlen(x).Length = 13 Then s = s & "0" & zahlen(x)
+                If zahlen(x).Length > 13 Then s = s & zahlen(x)
             Next
             RichTextBox1.Text = s
             Label2.Visible = True
