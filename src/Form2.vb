@@ -64,8 +64,6 @@ Public Class Form2
 
         '...splitlineTrenner...
         Dim z As Integer = 0
-        Dim j As Integer
-        Dim s As Integer = 0
         Dim abschnitte() As String
         Dim start As Integer = 0
         Dim maxlänge As Integer = 100
@@ -99,15 +97,10 @@ Public Class Form2
         ReDim zeichen(maxlänge)
         For splitline = 0 To abschnitte.Length - 1
 
-            s = 0
             text = abschnitte(splitline)
-            For n = 0 To abschnitte(splitline).ToString.Length - 1
-                zeichen(n) = (text.Substring(s, 1))
-
-                s = s + 1
+            For n = 0 To abschnitte(splitline).Length - 1
+                zeichen(n) = text.Substring(n, 1)
             Next
-
-            Dim code2array(text.Length) As Integer
 
             For o = 0 To text.Length - 1
 
@@ -117,13 +110,13 @@ Public Class Form2
                 End If
                 zeichencode = Char.ConvertToUtf32(zeichen(o), 0)
 
-                If zeichencode.ToString.Length = 1 Then
+                If zeichencode.Length = 1 Then
                     zeichencode = "000" & zeichencode
                 End If
-                If zeichencode.ToString.Length = 2 Then
+                If zeichencode.Length = 2 Then
                     zeichencode = "00" & zeichencode
                 End If
-                If zeichencode.ToString.Length = 3 Then
+                If zeichencode.Length = 3 Then
                     zeichencode = "0" & zeichencode
                 End If
 
@@ -203,23 +196,14 @@ Public Class Form2
         Dim s As Integer = 0
         Dim start As Integer = 0
         Dim z As Integer
-        Dim maxlänge As Integer = 100
-        Dim anzahl(text.Length - 1) As String
-        Dim y As Integer = 0
         Dim zeichen(text.Length - 1) As String
 
-        ProgressBar1.Maximum = anzahl.Length
+        ProgressBar1.Maximum = text.Length
 
-        y = 0
-
-        For s = 0 To text.ToString.Length - 1
-            zeichen(s) = text.Substring(y, 1)
-
-            y = y + 1
+        For s = 0 To text.Length - 1
+            zeichen(s) = text.Substring(s, 1)
         Next
 
-
-        Dim code2array(text.Length) As Integer
 
         For z = 0 To text.Length - 1
 
@@ -229,13 +213,13 @@ Public Class Form2
             End If
             zeichencode = Char.ConvertToUtf32(zeichen(z), 0)
 
-            If zeichencode.ToString.Length = 1 Then
+            If zeichencode.Length = 1 Then
                 zeichencode = "000" & zeichencode
             End If
-            If zeichencode.ToString.Length = 2 Then
+            If zeichencode.Length = 2 Then
                 zeichencode = "00" & zeichencode
             End If
-            If zeichencode.ToString.Length = 3 Then
+            If zeichencode.Length = 3 Then
                 zeichencode = "0" & zeichencode
             End If
 
@@ -286,7 +270,7 @@ Public Class Form2
 
         For z = 0 To codearray.Length - 1
             sw.WriteLine(codearray(z))
-            RichTextBox2.Text = RichTextBox2.Text + codearray(z).ToString & Environment.NewLine
+            RichTextBox2.Text = RichTextBox2.Text + codearray(z) & Environment.NewLine
 
 
         Next

@@ -59,7 +59,6 @@ Public Class Form3
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
             code = RichTextBox1.Text
-            Dim code2(code.Length / 4 - 1) As String
             Dim x As Integer = 0
             Dim y As Integer = 0
             ProgressBar1.Value = 0
